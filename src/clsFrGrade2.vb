@@ -1,5 +1,5 @@
 Partial Friend Class clsFrGrade2
-    Const TablePath As String = "\1036\FRANCE.A2B"
+    Const TablePath As String = "/1036/FRANCE.A2B"
 
     Const vocals As String = "aeiouy" 'pas de majuscules
     Const consonants As String = "bcdfghjklmnpqrstvwxzç" 'pas de majuscules
@@ -8,7 +8,7 @@ Partial Friend Class clsFrGrade2
     Const AccentuatedLetters As String = "àäâéèëêïîöôùüûÿç'" 'lettres accentuées
 
     ''' <summary>
-    ''' The loops use fixed counts, so the tables need at least: Loc 47, Pre 37, Ient 38, Suf 5,
+    ''' The loops use fixed counts, so the tables need at least: Loc 48, Pre 37, Ient 38, Suf 5,
     ''' Lettre 8, Termin 7, Bchar 24 entries.
     ''' </summary>
     Private Abrev As New Abrev_Array
@@ -293,7 +293,7 @@ Partial Friend Class clsFrGrade2
             If IsCaps(WIn.Chars(0)) Then WIn = "$" & WIn
             ' A word of two or more letters all in capitals gets "$$", a single leading capital
             ' "$". "ABC" becomes "$$abc" and "Abc" becomes "$abc".
-            If WIn.Length > 1 AndAlso WordIsCaps(WIn) Then WIn = "$" & WIn
+            If WIn.Length > 2 AndAlso WordIsCaps(WIn) Then WIn = "$" & WIn
         End If 'Cas des Majuscules
 
 
@@ -316,7 +316,7 @@ Partial Friend Class clsFrGrade2
         Dim PosEntrees As Integer, PosChanges As Integer, Entree As String, ChangerA As String
 
         Dim stSearch As String = StIn.ToLower
-        For PosEntrees = 0 To 46
+        For PosEntrees = 0 To 47
             Entree = Loc.Integral(PosEntrees)
 
             PosChanges = 0
@@ -342,7 +342,7 @@ Partial Friend Class clsFrGrade2
     Private Function ContractIdioms(ByRef word As String) As Boolean
         Dim idiom As String
 
-        For pos As Integer = 0 To 46
+        For pos As Integer = 0 To 47
             idiom = Loc.Integral(pos).Replace(" ", "_")
             ' Only the start of the word is tested, and whatever follows the idiom is kept.
             If word.StartsWith(idiom) Then
