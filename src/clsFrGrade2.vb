@@ -125,7 +125,7 @@ Partial Friend Class clsFrGrade2
         For Each ch As Char In txt
             If Char.ToLower(ch) >= "a"c And Char.ToLower(ch) <= "z"c Then
             ElseIf IsPunctuation(ch) Then
-            ElseIf IsAccentuated(ch) Then
+            ElseIf IsAccentuated(Char.ToLower(ch)) Then
             Else : Return False
             End If
         Next
@@ -527,7 +527,7 @@ Partial Friend Class clsFrGrade2
             'Traitement des Suffixes
             Dim SufLong As String = ""
 
-            For i = 1 To 6
+            For i = 0 To 6
                 ' With no early exit, the last matching Termin entry wins.
                 If Termin.Integral(i) = Right(Wbeg, Len(Termin.Integral(i))) Then SufLong = Termin.Integral(i) : Def = Termin.Contracted(i) : BonTer = Len(Termin.Integral(i))
             Next

@@ -24,6 +24,7 @@ Public Class ContractionTests
         Assert.Equal("$àat", Contract("Chat"))
         Assert.Equal("$$àat", Contract("CHAT"))
         Assert.Equal("$a", Contract("A"))
+        Assert.Equal("$école", Contract("École"))
         Assert.Equal("0bjbd", Contract("2024"))
     End Sub
 
@@ -46,6 +47,7 @@ Public Class ContractionTests
     Public Sub PrefixesAndTerminaisonsAreContracted()
         Assert.Equal("`p<t""", Contract("transporter"))
         Assert.Equal("biolg", Contract("biologie"))
+        Assert.Equal("stablt", Contract("stabilité"))
     End Sub
 
     <Fact>
