@@ -204,7 +204,7 @@ Partial Friend Class clsFrGrade2
         Loc.Contracted(39) = "k'h"
         'loc{ à=à cause; à\Fc
         Loc.Integral(40) = "à cause"
-        Loc.Contracted(40) = "à" & Chr(127) & "c "
+        Loc.Contracted(40) = "à" & Chr(127) & "c"
         'loc{ à=à mesure; à\Fm
         Loc.Integral(41) = "à mesure"
         Loc.Contracted(41) = "à" & Chr(127) & "m"
@@ -461,7 +461,7 @@ Partial Friend Class clsFrGrade2
         Ient.Integral(9) = "devient"
         Ient.Integral(10) = "déficient"
         Ient.Integral(11) = "détient"
-        Ient.Integral(12) = "entretien"
+        Ient.Integral(12) = "entretient"
         Ient.Integral(13) = "escient"
         Ient.Integral(14) = "impatient"
         Ient.Integral(15) = "inconvénient"

@@ -545,8 +545,10 @@ Partial Friend Class clsFrGrade2
                 Next
             End If
 
-            If PrefLong <> "" Then WordIn = Replace(WordIn, PrefLong, PrefBrai, 1, -1, CompareMethod.Text)
-            If SufLong <> "" Then WordIn = Replace(WordIn, SufLong, Def, 1, -1, CompareMethod.Text)
+            ' Only the leading prefix and the last occurrence of the suffix are contracted.
+            If PrefLong <> "" AndAlso Left(WordIn, Len(PrefLong)) = PrefLong Then WordIn = Replace(WordIn, PrefLong, PrefBrai, 1, 1, CompareMethod.Text)
+            Pos = InStrRev(WordIn, SufLong)
+            If SufLong <> "" AndAlso Pos > 0 Then WordIn = Left(WordIn, Pos - 1) & Def & Mid(WordIn, Pos + Len(SufLong))
 
             WordIn = sMaj & WordIn & Suff
 

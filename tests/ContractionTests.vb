@@ -48,6 +48,8 @@ Public Class ContractionTests
         Assert.Equal("`p<t""", Contract("transporter"))
         Assert.Equal("biolg", Contract("biologie"))
         Assert.Equal("stablt", Contract("stabilité"))
+        ' The prefix "en" is contracted only at the start, so the terminaison "vement" stays whole.
+        Assert.Equal("?lèvm", Contract("enlèvement"))
     End Sub
 
     <Fact>
