@@ -3,6 +3,9 @@ Imports Pronto.BrailleCoding
 Imports ProntoGrade2_FRA
 Imports Xunit
 
+' The host loads the plug-in from one thread, so the test classes run one after the other.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ' The plug-in as its host loads it: the translators registered by init and GetTranslators, and
 ' the functions other than contraction that they hand over.
 Public Class TranslatorsTests
