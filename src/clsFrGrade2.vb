@@ -8,8 +8,7 @@ Partial Friend Class clsFrGrade2
     Const AccentuatedLetters As String = "àäâéèëêïîöôùüûÿç'" 'lettres accentuées
 
     ''' <summary>
-    ''' The loops use fixed counts, so the tables need at least: Loc 48, Pre 37, Ient 38, Suf 5,
-    ''' Lettre 8, Termin 7, Bchar 24 entries.
+    ''' The loops run over each table up to its num, so every slot up to num must be filled.
     ''' </summary>
     Private Abrev As New Abrev_Array
     Private Loc As New Loc_Array
@@ -142,7 +141,7 @@ Partial Friend Class clsFrGrade2
 
     Private Function IsPrefixe(ByVal StrIn As String, ByRef StrOut As String) As Boolean
         Dim i As Integer
-        For i = 36 To 0 Step -1
+        For i = Pre_Array.num To 0 Step -1
             If StrIn = Pre.Integral(i) Then StrOut = Pre.Contracted(i) : Return True
         Next
         Return False
@@ -150,7 +149,7 @@ Partial Friend Class clsFrGrade2
 
     Private Function IsSuffixe(ByVal StrIn As String, ByRef StrOut As String) As Boolean
         Dim i As Integer
-        For i = 4 To 0 Step -1
+        For i = Suf_Array.num To 0 Step -1
             If StrIn = Suf.Integral(i) Then StrOut = Suf.Contracted(i) : Return True
         Next
         Return False
@@ -158,7 +157,7 @@ Partial Friend Class clsFrGrade2
 
 
     Private Function IsIent(ByVal StrIn As String) As Boolean
-        For i As Integer = 37 To 0 Step -1
+        For i As Integer = Ient_Array.num To 0 Step -1
             If StrIn = Ient.Integral(i) Then Return True
         Next
         Return False
@@ -246,7 +245,7 @@ Partial Friend Class clsFrGrade2
         If Len(WordIn) > 1 Then
             Dim i As Integer, j As Integer
             For i = 1 To Len(WordIn)
-                For j = 0 To 7
+                For j = 0 To Lettre_Array.num
                     ' Each entry is compared with one character, so only one-character Lettre
                     ' entries can match. Replace then changes every occurrence,
                     ' case-insensitively.
@@ -316,7 +315,7 @@ Partial Friend Class clsFrGrade2
         Dim PosEntrees As Integer, PosChanges As Integer, Entree As String, ChangerA As String
 
         Dim stSearch As String = StIn.ToLower
-        For PosEntrees = 0 To 47
+        For PosEntrees = 0 To Loc_Array.num
             Entree = Loc.Integral(PosEntrees)
 
             PosChanges = 0
@@ -342,7 +341,7 @@ Partial Friend Class clsFrGrade2
     Private Function ContractIdioms(ByRef word As String) As Boolean
         Dim idiom As String
 
-        For pos As Integer = 0 To 47
+        For pos As Integer = 0 To Loc_Array.num
             idiom = Loc.Integral(pos).Replace(" ", "_")
             ' Only the start of the word is tested, and whatever follows the idiom is kept.
             If word.StartsWith(idiom) Then
@@ -518,7 +517,7 @@ Partial Friend Class clsFrGrade2
             If Left(Wbeg, 2) = "re" Then PrefLong = "re" : PrefBrai = "'" : If Len(Wbeg) > 2 AndAlso IsVocal(Wbeg.Chars(2)) Then PrefBrai = "re"
 
 
-            For i = 1 To 36
+            For i = 1 To Pre_Array.num
                 ' One pass in table order from entry 1. Each entry that follows the prefix found
                 ' so far extends it, and BonPref records the length.
                 If Pre.Integral(i) = Mid(Wbeg, Len(PrefLong) + 1, Len(Pre.Integral(i))) Then PrefLong = PrefLong & Pre.Integral(i) : PrefBrai = PrefBrai & Pre.Contracted(i) : BonPref = Len(PrefLong)
@@ -527,7 +526,7 @@ Partial Friend Class clsFrGrade2
             'Traitement des Suffixes
             Dim SufLong As String = ""
 
-            For i = 0 To 6
+            For i = 0 To Termin_Array.num
                 ' With no early exit, the last matching Termin entry wins.
                 If Termin.Integral(i) = Right(Wbeg, Len(Termin.Integral(i))) Then SufLong = Termin.Integral(i) : Def = Termin.Contracted(i) : BonTer = Len(Termin.Integral(i))
             Next
@@ -647,7 +646,7 @@ Partial Friend Class clsFrGrade2
                 EndPos = Pos + Len(Regle.Integral(RegleOcc)) - 1
                 If Pos = 1 AndAlso Word.Length > EndPos AndAlso IsConsonant(Word(EndPos)) Then StOK = True
                 If Pos <> 1 AndAlso Word.Length > EndPos AndAlso IsConsonant(Word(EndPos)) Then
-                    For I = 0 To 36
+                    For I = 0 To Pre_Array.num
                         If Left(Word, Pos - 1) = Pre.Integral(I) Then StOK = True
                     Next
                 End If
@@ -669,7 +668,7 @@ Partial Friend Class clsFrGrade2
             Case 9
                 EndPos = Pos + Len(Regle.Integral(RegleOcc)) - 1
                 If Not (Pos = 1) And Word.Length > EndPos AndAlso IsConsonant(Word(EndPos)) Then
-                    For I = 0 To 36
+                    For I = 0 To Pre_Array.num
                         If Left(Word, Pos - 1) = Pre.Integral(I) Then StOK = True
                     Next
                 End If
@@ -695,7 +694,7 @@ Partial Friend Class clsFrGrade2
         Dim StrOut As String = ""
 
         For Each c As Char In StrIn
-            For i As Integer = 0 To 23
+            For i As Integer = 0 To Bchar_Array.num
                 If Bchar.Chara(i) = c Then
                     For j As Integer = 0 To 255
                         ' Fchar must hold at least 256 characters, and the position of Bchar.Value
