@@ -6,7 +6,7 @@ Partial Friend Class clsFrGrade2
         ''' VB array bounds are upper bounds, so each of these arrays holds eleven slots, 0 through
         ''' 10.
         ''' </summary>
-        Public Occurence(10), Position(10), Lenth(10) As Integer
+        Public Occurence(10), Position(10), Length(10) As Integer
         Public Regle(10) As Boolean
     End Class
 

@@ -165,23 +165,13 @@ Partial Friend Class clsFrGrade2
 
 
     Private Function IsPlural(ByVal Word As String) As Boolean
-        Dim Result As Boolean = False
-
-        If Len(Word) > 2 Then
-            ' A word needs more than two characters and a final "s" not preceded by "e": "chats"
-            ' is plural, "mes" is not.
-            If Right(Word, 1) = "s" And Mid(Word, Len(Word) - 1, 1) <> "e" Then Result = True
-        End If
-
-        Return Result
+        ' A word needs more than two characters and a final "s" not preceded by "e": "chats"
+        ' is plural, "mes" is not.
+        Return Len(Word) > 2 AndAlso Right(Word, 1) = "s" AndAlso Mid(Word, Len(Word) - 1, 1) <> "e"
     End Function
 
     Private Function IsIeur(ByVal Word As String) As Boolean
-        Dim Result As Boolean = False
-
-        If Right(Word, 4) = "ieur" Then Result = True
-
-        Return Result
+        Return Right(Word, 4) = "ieur"
     End Function
 
 
@@ -373,21 +363,21 @@ Partial Friend Class clsFrGrade2
 #Region "Abrev"
 
     Private Function FindAbbreviation(ByVal InWord As String) As String
-        Dim WordAsGenerated As String = InWord, bPrefera As Boolean = False, bPostfira As Boolean = False
+        Dim WordAsGenerated As String = InWord
         Dim IdxMatch As Integer, LenMatch As Integer = 0, i As Integer, LenAbrev As Integer
 
-        Dim Pref As String, Suff As String, WordAlph As String, Prof As Integer
+        Dim Pref As String, Suff As String, WordAlph As String, Pos As Integer
 
         WordAlph = InWord : Pref = "" : Suff = ""
 
         ' "$" capital marks count as punctuation, so they land in Pref and stay out of matching.
-        Dim b_Pont As Boolean = HavePonct(InWord, WordAlph, Pref, Suff)
+        HavePonct(InWord, WordAlph, Pref, Suff)
 
         ' Keeps the longest abbreviation found anywhere, case-insensitive. On equal length the
         ' earlier table entry stays.
         For i = 0 To Abrev.Integral.Length - 1
-            Prof = InStr(1, WordAlph, Abrev.Integral(i), CompareMethod.Text)
-            If Prof > 0 Then
+            Pos = InStr(1, WordAlph, Abrev.Integral(i), CompareMethod.Text)
+            If Pos > 0 Then
                 LenAbrev = Len(Abrev.Integral(i))
 
                 If LenAbrev > LenMatch Then
@@ -401,28 +391,28 @@ Partial Friend Class clsFrGrade2
 
         If LenMatch > 1 Then
 
-            Dim wordpref As String = "", wordpost As String = "", sAbr As String = Abrev.Contracted(IdxMatch), LenBef As Integer = 0
+            Dim wordpref As String = "", wordpost As String = "", sAbr As String = Abrev.Contracted(IdxMatch)
             Dim IsPrefixed As Boolean = False, IsSuffixed As Boolean = False
 
-            Prof = InStr(1, WordAlph, Abrev.Integral(IdxMatch), CompareMethod.Text)
-            Select Case Prof
+            Pos = InStr(1, WordAlph, Abrev.Integral(IdxMatch), CompareMethod.Text)
+            Select Case Pos
                 Case 1 : IsPrefixed = False
                 Case Is > 1
                     Select Case Abrev.BeginWord(IdxMatch)
                         Case False : WordAsGenerated = Pref & WordAlph & Suff : Return WordAsGenerated
                         ' Text before a mid-word match must equal a whole Pre entry, or the word
                         ' is returned unchanged.
-                        Case True : IsPrefixed = IsPrefixe(Left(WordAlph, Prof - 1), wordpref) : If IsPrefixed = False Then WordAsGenerated = Pref & WordAlph & Suff : Return WordAsGenerated
+                        Case True : IsPrefixed = IsPrefixe(Left(WordAlph, Pos - 1), wordpref) : If IsPrefixed = False Then WordAsGenerated = Pref & WordAlph & Suff : Return WordAsGenerated
                     End Select
             End Select
 
-            ' This is the length left after the match. For word "xaby" with "ab" at Prof 2: 4 - (2
+            ' This is the length left after the match. For word "xaby" with "ab" at Pos 2: 4 - (2
             ' + 1) = 1, so "y" must be a whole Suf entry.
-            Select Case Len(WordAlph) - (LenMatch + Len(Left(WordAlph, Prof - 1)))
+            Select Case Len(WordAlph) - (LenMatch + Len(Left(WordAlph, Pos - 1)))
                 Case Is > 0
                     Select Case Abrev.EndWord(IdxMatch)
                         Case False : WordAsGenerated = Pref & WordAlph & Suff : Return WordAsGenerated
-                        Case True : IsSuffixed = IsSuffixe(Right(WordAlph, Len(WordAlph) - (LenMatch + Len(Left(WordAlph, Prof - 1)))), wordpost) : If IsSuffixed = False Then WordAsGenerated = Pref & WordAlph & Suff : Return WordAsGenerated
+                        Case True : IsSuffixed = IsSuffixe(Right(WordAlph, Len(WordAlph) - (LenMatch + Len(Left(WordAlph, Pos - 1)))), wordpost) : If IsSuffixed = False Then WordAsGenerated = Pref & WordAlph & Suff : Return WordAsGenerated
                     End Select
             End Select
 
@@ -447,13 +437,13 @@ Partial Friend Class clsFrGrade2
         Dim i As Integer, k As Integer
         Dim BonTer As Integer = 0
         Dim Def As String, Suff As String
-        Dim Wbeg As String = WordIn, Ponct As Boolean
+        Dim Wbeg As String = WordIn
 
         Suff = ""
         Def = ""
         Dim sMaj As String = ""
 
-        Ponct = HavePonct(WordIn, Wbeg, sMaj, Suff)
+        HavePonct(WordIn, Wbeg, sMaj, Suff)
 
         ' Single letters and "or" pass through unchanged, marked final.
         If Len(Wbeg) = 1 Or Wbeg = "or" Then
@@ -474,7 +464,7 @@ Partial Friend Class clsFrGrade2
                 ' finds.
                 If Pos > 0 AndAlso (RegleOK(Wbeg, i, Len(Regle.Integral(i)), Pos) And k < 9) Then
                     k = k + 1
-                    Found.Occurence(k) = i : Found.Position(k) = Pos : Found.Lenth(k) = Len(Regle.Integral(i)) : Found.Regle(k) = True
+                    Found.Occurence(k) = i : Found.Position(k) = Pos : Found.Length(k) = Len(Regle.Integral(i)) : Found.Regle(k) = True
                 End If
             Next
 
@@ -537,7 +527,7 @@ Partial Friend Class clsFrGrade2
                         ' A rule applies only if it starts after the prefix and ends before the
                         ' suffix. For example, with length 10 and BonTer 3, a match at 5 of length
                         ' 2 ends at 6 ≤ 7. Replace then changes every occurrence.
-                        If Found.Position(i) > BonPref And Len(Wbeg) - BonTer >= Found.Position(i) + Found.Lenth(i) - 1 Then
+                        If Found.Position(i) > BonPref And Len(Wbeg) - BonTer >= Found.Position(i) + Found.Length(i) - 1 Then
                             WordIn = Replace(WordIn, Regle.Integral(Found.Occurence(i)), Regle.Contracted(Found.Occurence(i)), 1, -1, CompareMethod.Text)
                         End If
                     End If
@@ -556,10 +546,8 @@ Partial Friend Class clsFrGrade2
             ' From here BonPref is the length of the leading marks, not of the prefix.
             BonPref = Len(sMaj)
 
-            Dim HasTwoSigns As Boolean = Contains2Signs(WordIn, C, debsrch, BonPref)
-
             'Traitement des signes costauds
-            If HasTwoSigns = True Then
+            If Contains2Signs(WordIn, C, debsrch, BonPref) = True Then
                 For i = 1 To k
 
                     LenLast = 0
@@ -567,7 +555,7 @@ Partial Friend Class clsFrGrade2
                     If Found.Regle(i) = True Then
 
                         For j = 1 To k
-                            If Found.Position(j) < Found.Position(i) Then LenLast = LenLast + Found.Lenth(j) : LenLast = LenLast - 1
+                            If Found.Position(j) < Found.Position(i) Then LenLast = LenLast + Found.Length(j) : LenLast = LenLast - 1
                         Next
 
                         ' LenLast assumes each earlier match shrank to one character. For example,
@@ -586,8 +574,6 @@ Partial Friend Class clsFrGrade2
 
 
             'préfixe=pas occurence et mis en début du mot.
-
-            IsSmall = False
 
             IsSmall = ContainsOnlyLowSigns(WordIn)
 
@@ -629,7 +615,7 @@ Partial Friend Class clsFrGrade2
     ''' at the start, and before a consonant or at the end; 7 at the start before a consonant; 8 not
     ''' at the start; 9 as 3 but never at the start. Any other code gives False.
     ''' </summary>
-    Private Function RegleOK(ByVal Word As String, ByVal RegleOcc As Integer, ByVal Lenth As Integer, ByVal Pos As Integer) As Boolean
+    Private Function RegleOK(ByVal Word As String, ByVal RegleOcc As Integer, ByVal Length As Integer, ByVal Pos As Integer) As Boolean
         Dim I As Integer, StOK As Boolean = False
         Dim EndPos As Integer
         Select Case Regle.Regle(RegleOcc)
